@@ -1,0 +1,87 @@
+' Stand-in for Microsoft SQL Server, for running and testing Pedidos on a machine without one.
+' It listens on loopback TCP and speaks the part of the TDS protocol (7.4) that
+' System.Data.SqlClient uses for the Pedidos TableAdapters: PRELOGIN without encryption,
+' LOGIN7 for any user, SQL batches and sp_executesql RPC requests. The SQL itself runs in SQLite
+' (Microsoft.Data.Sqlite): each database is a file named after its Initial Catalog, attached as
+' schema dbo, and a new one is built from the T-SQL schema script the stand-in is given.
+Imports System.IO
+Imports System.Net
+Imports System.Net.Sockets
+Imports System.Threading
+Imports Microsoft.Data.Sqlite
+
+Public Class Server
+    Private ReadOnly listener As TcpListener
+    Private ReadOnly folder As String
+    Private ReadOnly scriptPath As String
+    Private ReadOnly sessions As New List(Of Session)
+
+    Public Sub New(port As Integer, folder As String, scriptPath As String)
+        Me.listener = New TcpListener(IPAddress.Loopback, port)
+        Me.folder = folder
+        Me.scriptPath = scriptPath
+    End Sub
+
+    Public Sub Start()
+        Directory.CreateDirectory(folder)
+        listener.Start()
+        Dim accepting As New Thread(AddressOf AcceptLoop) With {.IsBackground = True}
+        accepting.Start()
+    End Sub
+
+    Public Sub [Stop]()
+        listener.Stop()
+        SyncLock sessions
+            For Each s In sessions
+                s.Close()
+            Next
+        End SyncLock
+    End Sub
+
+    Private Sub AcceptLoop()
+        Do
+            Dim client As TcpClient
+            Try
+                client = listener.AcceptTcpClient()
+            Catch ex As SocketException
+                Return
+            Catch ex As ObjectDisposedException
+                Return
+            End Try
+            Dim s As New Session(Me, client)
+            SyncLock sessions
+                sessions.Add(s)
+            End SyncLock
+            Dim worker As New Thread(AddressOf s.Run) With {.IsBackground = True}
+            worker.Start()
+        Loop
+    End Sub
+
+    ' Opens the database named by a login's Initial Catalog; a new one gets the schema script.
+    Friend Function OpenDatabase(name As String) As SqliteConnection
+        Dim file = Path.Combine(folder, name & ".db")
+        Dim db As New SqliteConnection("Data Source=:memory:;Pooling=False")
+        db.Open()
+        SyncLock Me
+            Dim isNew = Not IO.File.Exists(file)
+            Using attach = db.CreateCommand()
+                attach.CommandText = "ATTACH DATABASE @file AS dbo"
+                attach.Parameters.AddWithValue("@file", file)
+                attach.ExecuteNonQuery()
+            End Using
+            If isNew AndAlso scriptPath IsNot Nothing Then RunScript(db, IO.File.ReadAllText(scriptPath))
+        End SyncLock
+        Return db
+    End Function
+
+    ' Runs a T-SQL script batch by batch, translating only what SQLite lacks: GO and IDENTITY.
+    Private Shared Sub RunScript(db As SqliteConnection, script As String)
+        For Each batch In Regex.Split(script, "^\s*GO\s*$", RegexOptions.Multiline Or RegexOptions.IgnoreCase)
+            If batch.Trim() = "" Then Continue For
+            Using cmd = db.CreateCommand()
+                cmd.CommandText = Regex.Replace(batch, "\w+\s*(\([\d\s,]*\))?\s+IDENTITY\s*(\([\d\s,]*\))?", "INTEGER", RegexOptions.IgnoreCase)
+                cmd.ExecuteNonQuery()
+            End Using
+        Next
+    End Sub
+End Class
