@@ -14,7 +14,6 @@ Public Class Server
     Private ReadOnly listener As TcpListener
     Private ReadOnly folder As String
     Private ReadOnly scriptPath As String
-    Private ReadOnly sessions As New List(Of Session)
 
     Public Sub New(port As Integer, folder As String, scriptPath As String)
         Me.listener = New TcpListener(IPAddress.Loopback, port)
@@ -29,13 +28,9 @@ Public Class Server
         accepting.Start()
     End Sub
 
+    ' Stops taking connections; open ones end as their clients close them.
     Public Sub [Stop]()
         listener.Stop()
-        SyncLock sessions
-            For Each s In sessions
-                s.Close()
-            Next
-        End SyncLock
     End Sub
 
     Private Sub AcceptLoop()
@@ -48,11 +43,7 @@ Public Class Server
             Catch ex As ObjectDisposedException
                 Return
             End Try
-            Dim s As New Session(Me, client)
-            SyncLock sessions
-                sessions.Add(s)
-            End SyncLock
-            Dim worker As New Thread(AddressOf s.Run) With {.IsBackground = True}
+            Dim worker As New Thread(AddressOf New Session(Me, client).Run) With {.IsBackground = True}
             worker.Start()
         Loop
     End Sub

@@ -43,30 +43,34 @@ Friend Class Session
                 Dim message = ReadMessage(type)
                 If message Is Nothing Then Exit Do
                 reply.SetLength(0)
-                Select Case type
-                    Case PreloginRequest : Prelogin()
-                    Case LoginRequest : Login(message)
-                    Case BatchRequest
-                        Dim headers = BitConverter.ToInt32(message, 0)
-                        Execute(Encoding.Unicode.GetString(message, headers, message.Length - headers), New List(Of SqliteParameter)(), False)
-                    Case RpcRequest : Rpc(message)
-                    Case AttentionRequest : Done(DoneToken, DoneAttention, 0)
-                    Case Else
-                        ErrorToken($"TDS request type {type} is not supported.")
-                        Done(DoneToken, DoneError, 0)
-                End Select
+                Try
+                    Answer(type, message)
+                Catch ex As Exception When Not TypeOf ex Is IOException
+                    reply.SetLength(0)
+                    ErrorToken(ex.Message)
+                    Done(DoneToken, DoneError, 0)
+                End Try
                 Send()
             Loop
         Catch ex As IOException
         Catch ex As ObjectDisposedException
         Finally
-            Close()
+            client.Close()
+            db?.Dispose()
         End Try
     End Sub
 
-    Public Sub Close()
-        client.Close()
-        db?.Dispose()
+    Private Sub Answer(type As Byte, message As Byte())
+        Select Case type
+            Case PreloginRequest : Prelogin()
+            Case LoginRequest : Login(message)
+            Case BatchRequest
+                Dim headers = BitConverter.ToInt32(message, 0)
+                Execute(Encoding.Unicode.GetString(message, headers, message.Length - headers), New List(Of SqliteParameter)(), False)
+            Case RpcRequest : Rpc(message)
+            Case AttentionRequest : Done(DoneToken, DoneAttention, 0)
+            Case Else : Throw New NotSupportedException($"TDS request type {type} is not supported.")
+        End Select
     End Sub
 
     ' Reads the packets of one request up to the one marked end of message.
@@ -149,9 +153,7 @@ Friend Class Session
             values.Add(New SqliteParameter(name, If(ReadValue(message, pos), DBNull.Value)))
         Loop
         If Not procedure.EndsWith("sp_executesql", StringComparison.OrdinalIgnoreCase) OrElse values.Count = 0 Then
-            ErrorToken($"Could not find stored procedure '{procedure}'.")
-            Done(DoneProcToken, DoneError, 0)
-            Return
+            Throw New NotSupportedException($"Could not find stored procedure '{procedure}'.")
         End If
         Execute(CStr(values(0).Value), values.Skip(2).ToList(), True)
     End Sub

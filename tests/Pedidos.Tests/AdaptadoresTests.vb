@@ -137,12 +137,12 @@ Public Class AdaptadoresTests
     Public Sub Transacciones()
         Using conexion As New SqlConnection(ConfigurationManager.ConnectionStrings("PosDBConnectionString2").ConnectionString)
             conexion.Open()
-            Dim insertar As New SqlCommand("INSERT INTO dbo.Transacciones (TipDoc, Codigo, TrCant, TrPrecio, TrTotal, TrDesProd, TrFecDoc, CodClie, TrNamClie, NumeroDoc) VALUES (@TipDoc, @Codigo, 2, 7.5, 15, NULL, @Fecha, 201, @Cliente, @Numero)", conexion)
-            insertar.Parameters.AddWithValue("@TipDoc", "FAC")
-            insertar.Parameters.AddWithValue("@Codigo", "T-1")
-            insertar.Parameters.AddWithValue("@Fecha", #2026-12-12 09:30:00#)
-            insertar.Parameters.AddWithValue("@Cliente", "Ana Peña")
-            insertar.Parameters.AddWithValue("@Numero", 1234D)
+            Dim insertar As New SqlCommand("INSERT INTO dbo.Transacciones (TipDoc, Codigo, TrCant, TrPrecio, TrTotal, TrDesProd, TrFecDoc, CodClie, TrNamClie, NumeroDoc) VALUES (@TipDoc, @Codigo, @TrCant, @TrPrecio, @TrTotal, @TrDesProd, @TrFecDoc, @CodClie, @TrNamClie, @NumeroDoc)", conexion)
+            Dim valores As New Dictionary(Of String, Object) From {{"@TipDoc", "FAC"}, {"@Codigo", "T-1"}, {"@TrCant", 2D}, {"@TrPrecio", 7.5D}, {"@TrTotal", 15D},
+                {"@TrDesProd", DBNull.Value}, {"@TrFecDoc", #2026-12-12 09:30:00#}, {"@CodClie", 201D}, {"@TrNamClie", "Ana Peña"}, {"@NumeroDoc", 1234D}}
+            For Each valor In valores
+                insertar.Parameters.AddWithValue(valor.Key, valor.Value)
+            Next
             Assert.Equal(1, insertar.ExecuteNonQuery())
         End Using
 
