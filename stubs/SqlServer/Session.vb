@@ -222,11 +222,10 @@ Friend Class Session
         w.Write(CUShort(n))
         For i = 0 To n - 1
             Dim column = i
-            Dim sample = rows.Select(Function(row) row(column)).FirstOrDefault(Function(v) Not TypeOf v Is DBNull)
-            types(i) = WireType(declared(i), sample)
+            Dim present = rows.Select(Function(row) row(column)).Where(Function(v) Not TypeOf v Is DBNull).ToList()
+            types(i) = WireType(declared(i), present.FirstOrDefault())
             If types(i) = Wire.Number Then
-                scales(i) = rows.Select(Function(row) row(column)).Where(Function(v) Not TypeOf v Is DBNull).
-                    Select(Function(v) CByte(Decimal.GetBits(Convert.ToDecimal(v, CultureInfo.InvariantCulture))(3) >> 16 And &HFF)).DefaultIfEmpty(CByte(0)).Max()
+                scales(i) = present.Select(Function(v) CByte(Decimal.GetBits(Convert.ToDecimal(v, CultureInfo.InvariantCulture))(3) >> 16 And &HFF)).DefaultIfEmpty(CByte(0)).Max()
             End If
             w.Write(0)
             w.Write(CUShort(1))
@@ -309,7 +308,7 @@ Friend Class Session
                 w.Write(magnitude, 0, Math.Min(16, magnitude.Length))
                 w.Write(New Byte(15 - Math.Min(16, magnitude.Length)) {})
             Case Wire.DateTime
-                Dim ticks = If(TypeOf value Is String, DateTime.Parse(CStr(value), invariant), Convert.ToDateTime(value, invariant)).Ticks - BaseDate.Ticks
+                Dim ticks = Convert.ToDateTime(value, invariant).Ticks - BaseDate.Ticks
                 Dim days = CInt(ticks \ TimeSpan.TicksPerDay)
                 Dim time = CInt(Math.Floor((ticks Mod TimeSpan.TicksPerDay) / TimeSpan.TicksPerMillisecond * 0.3 + 0.5))
                 If time >= 300 * 86400 Then
