@@ -223,7 +223,7 @@ Friend Class Session
         For i = 0 To n - 1
             Dim column = i
             Dim present = rows.Select(Function(row) row(column)).Where(Function(v) Not TypeOf v Is DBNull).ToList()
-            types(i) = WireType(declared(i), present.FirstOrDefault())
+            types(i) = WireType(declared(i), If(present.FirstOrDefault(Function(v) TypeOf v Is Double), present.FirstOrDefault()))
             If types(i) = Wire.Number Then
                 scales(i) = present.Select(Function(v) CByte(Decimal.GetBits(Convert.ToDecimal(v, CultureInfo.InvariantCulture))(3) >> 16 And &HFF)).DefaultIfEmpty(CByte(0)).Max()
             End If
@@ -256,7 +256,8 @@ Friend Class Session
             Case "nchar", "nvarchar", "ntext" : Return Wire.UnicodeText
             Case "image", "varbinary", "binary" : Return Wire.Binary
         End Select
-        ' No SQL Server type declared (an expression, or a type SQLite names): the value's type.
+        ' No SQL Server type declared (an expression, or a type SQLite names): the value's type,
+        ' where ResultSet hands a real over any integer of the same column, so no fraction is lost.
         If TypeOf sample Is Long Then Return Wire.Int64
         If TypeOf sample Is Double Then Return Wire.Float
         If TypeOf sample Is Byte() Then Return Wire.Binary

@@ -120,7 +120,8 @@ Public Class AdaptadoresTests
         Dim lineas As New PedidoenEsperaDetTableAdapter()
         InsertarLinea(lineas, 9101D, 1, "R-1", 2D, "Té verde")
         InsertarLinea(lineas, 9102D, 1, "R-1", 1.5D, "Té verde")
-        InsertarLinea(lineas, 9102D, 2, "R-2", 4D, "Sin foto")
+        InsertarLinea(lineas, 9101D, 2, "0-R", 2D, "Sin foto")
+        InsertarLinea(lineas, 9102D, 2, "0-R", 4D, "Sin foto")
 
         Dim resumen As New DataSet.MaeViewResumenDataTable()
         Call New MaeViewResumenTableAdapter().Fill(resumen)
@@ -128,8 +129,8 @@ Public Class AdaptadoresTests
         Assert.Equal(3.5D, te.PedCantidad)
         Assert.Equal("Té verde", te.PedDesProd)
         Assert.Equal(New Byte() {4, 5}, te.ProImg)
-        Dim otro = resumen.Single(Function(r) r.Codigo = "R-2")
-        Assert.Equal(4D, otro.PedCantidad)
+        Dim otro = resumen.Single(Function(r) r.Codigo = "0-R")
+        Assert.Equal(6D, otro.PedCantidad)
         Assert.True(otro.IsProImgNull())
     End Sub
 
