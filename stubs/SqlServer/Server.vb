@@ -53,6 +53,8 @@ Public Class Server
         Dim file = Path.Combine(folder, name & ".db")
         Dim db As New SqliteConnection("Data Source=:memory:;Pooling=False")
         db.Open()
+        ' The collation that Session announces: text compares without case and trailing spaces.
+        db.CreateCollation("SQL_Latin1_General_CP1_CI_AS", Function(x, y) String.Compare(x.TrimEnd(" "c), y.TrimEnd(" "c), StringComparison.OrdinalIgnoreCase))
         SyncLock Me
             Dim isNew = Not IO.File.Exists(file)
             Using attach = db.CreateCommand()
@@ -65,12 +67,14 @@ Public Class Server
         Return db
     End Function
 
-    ' Runs a T-SQL script batch by batch, translating only what SQLite lacks: GO and IDENTITY.
+    ' Runs a T-SQL script batch by batch, translating only what SQLite lacks: GO, IDENTITY, and
+    ' the collation and length limit of char(n) and varchar(n) columns.
     Private Shared Sub RunScript(db As SqliteConnection, script As String)
         For Each batch In Regex.Split(script, "^\s*GO\s*$", RegexOptions.Multiline Or RegexOptions.IgnoreCase)
             If batch.Trim() = "" Then Continue For
             Using cmd = db.CreateCommand()
                 cmd.CommandText = Regex.Replace(batch, "\w+\s*(\([\d\s,]*\))?\s+IDENTITY\s*(\([\d\s,]*\))?", "INTEGER", RegexOptions.IgnoreCase)
+                cmd.CommandText = Regex.Replace(cmd.CommandText, "(\[\w+\])\s+n?(var)?char\s*\((\d+)\)", "$0 COLLATE SQL_Latin1_General_CP1_CI_AS CHECK (length($1) <= $3)", RegexOptions.IgnoreCase)
                 cmd.ExecuteNonQuery()
             End Using
         Next
