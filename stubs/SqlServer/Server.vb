@@ -67,13 +67,15 @@ Public Class Server
         Return db
     End Function
 
-    ' Runs a T-SQL script batch by batch, translating only what SQLite lacks: GO, IDENTITY, and
-    ' the collation and length limit of char(n) and varchar(n) columns.
+    ' Runs a T-SQL script batch by batch, translating only what SQLite lacks: GO, IDENTITY (the
+    ' table's key, which never hands out a number twice), and the collation and length limit of
+    ' char(n) and varchar(n) columns.
     Private Shared Sub RunScript(db As SqliteConnection, script As String)
         For Each batch In Regex.Split(script, "^\s*GO\s*$", RegexOptions.Multiline Or RegexOptions.IgnoreCase)
             If batch.Trim() = "" Then Continue For
             Using cmd = db.CreateCommand()
-                cmd.CommandText = Regex.Replace(batch, "\w+\s*(\([\d\s,]*\))?\s+IDENTITY\s*(\([\d\s,]*\))?", "INTEGER", RegexOptions.IgnoreCase)
+                cmd.CommandText = Regex.Replace(batch, "\w+\s*(\([\d\s,]*\))?\s+IDENTITY\s*(\([\d\s,]*\))?", "INTEGER PRIMARY KEY AUTOINCREMENT", RegexOptions.IgnoreCase)
+                If cmd.CommandText <> batch Then cmd.CommandText = Regex.Replace(cmd.CommandText, ",\s*CONSTRAINT\s+\[\w+\]\s+PRIMARY KEY\s*\([^)]*\)", "", RegexOptions.IgnoreCase)
                 cmd.CommandText = Regex.Replace(cmd.CommandText, "(\[\w+\])\s+n?(var)?char\s*\((\d+)\)", "$0 COLLATE SQL_Latin1_General_CP1_CI_AS CHECK (length($1) <= $3)", RegexOptions.IgnoreCase)
                 cmd.ExecuteNonQuery()
             End Using

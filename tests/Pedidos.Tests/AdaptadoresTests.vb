@@ -80,6 +80,9 @@ Public Class AdaptadoresTests
         Assert.Equal(1, adapter.Delete(id))
         Assert.Null(adapter.GetData().FindByPedidoId(id))
         Assert.NotNull(adapter.GetData().FindByPedidoId(pedidos(1).PedidoId))
+        Assert.Equal(1, adapter.Delete(pedidos(1).PedidoId))
+        InsertarPedido(adapter, "Pedido tres", 10D)
+        Assert.True(adapter.GetData().Single(Function(p) p.PedClienteNam = "Pedido tres").PedidoId > pedidos(1).PedidoId)
     End Sub
 
     <Fact>
