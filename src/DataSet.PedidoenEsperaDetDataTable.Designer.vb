@@ -1,8 +1,460 @@
+Option Strict Off
+Option Explicit On
+
 Partial Public Class DataSet
     Inherits Global.System.Data.DataSet
     
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class PedidoenEsperaDetDataTable
         Inherits Global.System.Data.TypedTableBase(Of PedidoenEsperaDetRow)
+        
+        Private columnPedidoId As Global.System.Data.DataColumn
+        
+        Private columnPedNoLin As Global.System.Data.DataColumn
+        
+        Private columnCodigo As Global.System.Data.DataColumn
+        
+        Private columnBodCod As Global.System.Data.DataColumn
+        
+        Private columnPedCantidad As Global.System.Data.DataColumn
+        
+        Private columnPedBonificado As Global.System.Data.DataColumn
+        
+        Private columnPedPrecio As Global.System.Data.DataColumn
+        
+        Private columnPedSubTotal As Global.System.Data.DataColumn
+        
+        Private columnPedDstTotal As Global.System.Data.DataColumn
+        
+        Private columnPedIsvTotal As Global.System.Data.DataColumn
+        
+        Private columnPedGravTotal As Global.System.Data.DataColumn
+        
+        Private columnPedExenTotal As Global.System.Data.DataColumn
+        
+        Private columnPedNeto As Global.System.Data.DataColumn
+        
+        Private columnPedPagIsv As Global.System.Data.DataColumn
+        
+        Private columnPedPorIsv As Global.System.Data.DataColumn
+        
+        Private columnPedPorDsto As Global.System.Data.DataColumn
+        
+        Private columnPedObs As Global.System.Data.DataColumn
+        
+        Private columnPedExonerado As Global.System.Data.DataColumn
+        
+        Private columnPedYaImpreso As Global.System.Data.DataColumn
+        
+        Private columnPedDesProd As Global.System.Data.DataColumn
+        
+        Private columnPedPagIC As Global.System.Data.DataColumn
+        
+        Private columnPedPorIC As Global.System.Data.DataColumn
+        
+        Private columnPedImptC As Global.System.Data.DataColumn
+        
+        Private columnPedPagPropina As Global.System.Data.DataColumn
+        
+        Private columnPedPorPropina As Global.System.Data.DataColumn
+        
+        Private columnPedTotPropina As Global.System.Data.DataColumn
+        
+        Private columnPedTipoVenta As Global.System.Data.DataColumn
+        
+        Private columnPedPrecioSin As Global.System.Data.DataColumn
+        
+        Private columnCodigoCIde As Global.System.Data.DataColumn
+        
+        Private columnPedLinR As Global.System.Data.DataColumn
+        
+        Private columnPedCheckC As Global.System.Data.DataColumn
+        
+        Private columnPedHoraEntregado As Global.System.Data.DataColumn
+        
+        Private columnPedEntregado As Global.System.Data.DataColumn
+        
+        Private columnPedValCuarta As Global.System.Data.DataColumn
+        
+        Private columnPedValTercera As Global.System.Data.DataColumn
+        
+        Private columnPedPorCuarta As Global.System.Data.DataColumn
+        
+        Private columnPedPorTercera As Global.System.Data.DataColumn
+        
+        Private columnPedCantPedir As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "PedidoenEsperaDet"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PedidoIdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPedidoId
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PedNoLinColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPedNoLin
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property BodCodColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBodCod
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PedCantidadColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPedCantidad
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PedBonificadoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPedBonificado
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PedPrecioColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPedPrecio
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PedSubTotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPedSubTotal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PedDstTotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPedDstTotal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PedIsvTotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPedIsvTotal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PedGravTotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPedGravTotal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PedExenTotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPedExenTotal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PedNetoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPedNeto
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PedPagIsvColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPedPagIsv
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PedPorIsvColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPedPorIsv
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PedPorDstoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPedPorDsto
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PedObsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPedObs
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PedExoneradoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPedExonerado
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PedYaImpresoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPedYaImpreso
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PedDesProdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPedDesProd
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PedPagICColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPedPagIC
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PedPorICColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPedPorIC
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PedImptCColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPedImptC
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PedPagPropinaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPedPagPropina
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PedPorPropinaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPedPorPropina
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PedTotPropinaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPedTotPropina
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PedTipoVentaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPedTipoVenta
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PedPrecioSinColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPedPrecioSin
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CodigoCIdeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigoCIde
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PedLinRColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPedLinR
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PedCheckCColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPedCheckC
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PedHoraEntregadoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPedHoraEntregado
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PedEntregadoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPedEntregado
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PedValCuartaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPedValCuarta
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PedValTerceraColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPedValTercera
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PedPorCuartaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPedPorCuarta
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PedPorTerceraColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPedPorTercera
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PedCantPedirColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPedCantPedir
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Default Public ReadOnly Property Item(ByVal index As Integer) As PedidoenEsperaDetRow
+            Get
+                Return CType(Me.Rows(index),PedidoenEsperaDetRow)
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event PedidoenEsperaDetRowChanging As PedidoenEsperaDetRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event PedidoenEsperaDetRowChanged As PedidoenEsperaDetRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event PedidoenEsperaDetRowDeleting As PedidoenEsperaDetRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event PedidoenEsperaDetRowDeleted As PedidoenEsperaDetRowChangeEventHandler
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
@@ -340,33 +792,6 @@ Partial Public Class DataSet
             xs.Add(dsSchema)
             Return type
         End Function
-    End Class
-    
-    '''<summary>
-    '''Represents the strongly named DataTable class.
-    '''</summary>
-    <Global.System.Serializable(),  _
-     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Partial Public Class MaeViewResumenDataTable
-        Inherits Global.System.Data.TypedTableBase(Of MaeViewResumenRow)
-        
-        Private columnProImg As Global.System.Data.DataColumn
-        
-        Private columnCodigo As Global.System.Data.DataColumn
-        
-        Private columnPedCantidad As Global.System.Data.DataColumn
-        
-        Private columnPedDesProd As Global.System.Data.DataColumn
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Sub New()
-            MyBase.New
-            Me.TableName = "MaeViewResumen"
-            Me.BeginInit
-            Me.InitClass
-            Me.EndInit
-        End Sub
         
     End Class
     

@@ -1,8 +1,185 @@
+Option Strict Off
+Option Explicit On
+
 Partial Public Class DataSet
     Inherits Global.System.Data.DataSet
     
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
     Partial Public Class PedidoenEsperaRow
         Inherits Global.System.Data.DataRow
+        
+        Private tablePedidoenEspera As PedidoenEsperaDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablePedidoenEspera = CType(Me.Table,PedidoenEsperaDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property PedidoId() As Decimal
+            Get
+                Return CType(Me(Me.tablePedidoenEspera.PedidoIdColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablePedidoenEspera.PedidoIdColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property PedFecha() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tablePedidoenEspera.PedFechaColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PedFecha' in table 'PedidoenEspera' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePedidoenEspera.PedFechaColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property PedCliente() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablePedidoenEspera.PedClienteColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PedCliente' in table 'PedidoenEspera' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePedidoenEspera.PedClienteColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property PedClienteNam() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePedidoenEspera.PedClienteNamColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PedClienteNam' in table 'PedidoenEspera' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePedidoenEspera.PedClienteNamColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property PedTotalNeto() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablePedidoenEspera.PedTotalNetoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PedTotalNeto' in table 'PedidoenEspera' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePedidoenEspera.PedTotalNetoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property PedClienteObs() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePedidoenEspera.PedClienteObsColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PedClienteObs' in table 'PedidoenEspera' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePedidoenEspera.PedClienteObsColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property PedClienteRtn() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePedidoenEspera.PedClienteRtnColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PedClienteRtn' in table 'PedidoenEspera' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePedidoenEspera.PedClienteRtnColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property PedClienteDire() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePedidoenEspera.PedClienteDireColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PedClienteDire' in table 'PedidoenEspera' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePedidoenEspera.PedClienteDireColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property PedClienteEmpresa() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePedidoenEspera.PedClienteEmpresaColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PedClienteEmpresa' in table 'PedidoenEspera' is DBNull"& _ 
+                            ".", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePedidoenEspera.PedClienteEmpresaColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property PedClienteEmail() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePedidoenEspera.PedClienteEmailColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PedClienteEmail' in table 'PedidoenEspera' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePedidoenEspera.PedClienteEmailColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property PedClientePhone() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePedidoenEspera.PedClientePhoneColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PedClientePhone' in table 'PedidoenEspera' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePedidoenEspera.PedClientePhoneColumn) = value
+            End Set
+        End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
@@ -474,74 +651,6 @@ Partial Public Class DataSet
         Public Sub SetPedImpresoNull()
             Me(Me.tablePedidoenEspera.PedImpresoColumn) = Global.System.Convert.DBNull
         End Sub
-    End Class
-    
-    '''<summary>
-    '''Represents strongly named DataRow class.
-    '''</summary>
-    Partial Public Class PedidoenEsperaDetRow
-        Inherits Global.System.Data.DataRow
-        
-        Private tablePedidoenEsperaDet As PedidoenEsperaDetDataTable
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
-            MyBase.New(rb)
-            Me.tablePedidoenEsperaDet = CType(Me.Table,PedidoenEsperaDetDataTable)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Property PedidoId() As Decimal
-            Get
-                Return CType(Me(Me.tablePedidoenEsperaDet.PedidoIdColumn),Decimal)
-            End Get
-            Set
-                Me(Me.tablePedidoenEsperaDet.PedidoIdColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Property PedNoLin() As Integer
-            Get
-                Return CType(Me(Me.tablePedidoenEsperaDet.PedNoLinColumn),Integer)
-            End Get
-            Set
-                Me(Me.tablePedidoenEsperaDet.PedNoLinColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Property Codigo() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tablePedidoenEsperaDet.CodigoColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo' in table 'PedidoenEsperaDet' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tablePedidoenEsperaDet.CodigoColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Property BodCod() As Short
-            Get
-                Try 
-                    Return CType(Me(Me.tablePedidoenEsperaDet.BodCodColumn),Short)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'BodCod' in table 'PedidoenEsperaDet' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tablePedidoenEsperaDet.BodCodColumn) = value
-            End Set
-        End Property
         
     End Class
     

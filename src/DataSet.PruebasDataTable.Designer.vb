@@ -4,8 +4,33 @@ Option Explicit On
 Partial Public Class DataSet
     Inherits Global.System.Data.DataSet
     
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class PruebasDataTable
         Inherits Global.System.Data.TypedTableBase(Of PruebasRow)
+        
+        Private columnCodigo As Global.System.Data.DataColumn
+        
+        Private columnNombre As Global.System.Data.DataColumn
+        
+        Private columnTelefono As Global.System.Data.DataColumn
+        
+        Private columnSaldo As Global.System.Data.DataColumn
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event PruebasRowChanging As PruebasRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event PruebasRowChanged As PruebasRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event PruebasRowDeleting As PruebasRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event PruebasRowDeleted As PruebasRowChangeEventHandler
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
@@ -271,243 +296,6 @@ Partial Public Class DataSet
             xs.Add(dsSchema)
             Return type
         End Function
-    End Class
-    
-    '''<summary>
-    '''Represents strongly named DataRow class.
-    '''</summary>
-    Partial Public Class ClientesRow
-        Inherits Global.System.Data.DataRow
-        
-        Private tableClientes As ClientesDataTable
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
-            MyBase.New(rb)
-            Me.tableClientes = CType(Me.Table,ClientesDataTable)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Property CodClie() As Decimal
-            Get
-                Return CType(Me(Me.tableClientes.CodClieColumn),Decimal)
-            End Get
-            Set
-                Me(Me.tableClientes.CodClieColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Property NamClie() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableClientes.NamClieColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'NamClie' in table 'Clientes' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableClientes.NamClieColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Property DireClie() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableClientes.DireClieColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'DireClie' in table 'Clientes' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableClientes.DireClieColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Property PhonClie() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableClientes.PhonClieColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'PhonClie' in table 'Clientes' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableClientes.PhonClieColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Property MailClie() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableClientes.MailClieColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'MailClie' in table 'Clientes' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableClientes.MailClieColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Property RtnClie() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableClientes.RtnClieColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'RtnClie' in table 'Clientes' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableClientes.RtnClieColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Property DiasCred() As Short
-            Get
-                Try 
-                    Return CType(Me(Me.tableClientes.DiasCredColumn),Short)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'DiasCred' in table 'Clientes' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableClientes.DiasCredColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Property CarSalDoc() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableClientes.CarSalDocColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CarSalDoc' in table 'Clientes' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableClientes.CarSalDocColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Property Foto() As Byte()
-            Get
-                Try 
-                    Return CType(Me(Me.tableClientes.FotoColumn),Byte())
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Foto' in table 'Clientes' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableClientes.FotoColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Property LimiteC() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableClientes.LimiteCColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'LimiteC' in table 'Clientes' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableClientes.LimiteCColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Property FaxClie() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableClientes.FaxClieColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'FaxClie' in table 'Clientes' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableClientes.FaxClieColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Property CelularClie() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableClientes.CelularClieColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CelularClie' in table 'Clientes' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableClientes.CelularClieColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Property RepreClie() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableClientes.RepreClieColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'RepreClie' in table 'Clientes' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableClientes.RepreClieColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Property CntNivel4() As Short
-            Get
-                Try 
-                    Return CType(Me(Me.tableClientes.CntNivel4Column),Short)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CntNivel4' in table 'Clientes' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableClientes.CntNivel4Column) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Property CntNivel3() As Short
-            Get
-                Try 
-                    Return CType(Me(Me.tableClientes.CntNivel3Column),Short)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CntNivel3' in table 'Clientes' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableClientes.CntNivel3Column) = value
-            End Set
-        End Property
         
     End Class
     
